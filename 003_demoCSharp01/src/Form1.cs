@@ -20,7 +20,7 @@ namespace demo_CSharp01
             // Items are "1", "2", "3" in that order, so index + 1 matches the shown text; picking
             // "2" (index 1) writes 2. A cleared selection (-1) writes 0.
             slot = (short)Convert.ToInt16(ComboBox1.SelectedIndex + 1);
-            UserShare.Set_INT(21, slot);
+            UserShare.Set_DINT(21, slot);
         }
 
         /// <summary>
@@ -76,12 +76,12 @@ namespace demo_CSharp01
             // form stalls.
             timer1.Interval = 250;
             // The first Tick arrives through the message loop, so it cannot run before this
-            // handler returns and register 21 has been written.
+            // handler returns and register 21 has been read.
             timer1.Enabled = true;
 
-            // Register 21 is also written by ComboBox1_SelectedIndexChanged. This call sets it to
-            // 0 at start-up.
-            UserShare.Set_DINT(21, value);       //Register_Index = 21,left DO select Slot
+            // Register 21 is written by ComboBox1_SelectedIndexChanged. This call reads the mode
+            // stored there at start-up.
+            UserShare.Get_DINT(21, out value);       //Register_Index = 21,left DO select Slot
 
             // Only modes 1 to 3 have a combo entry. Subtracting 1 undoes the +1 in
             // ComboBox1_SelectedIndexChanged, and setting SelectedIndex raises that handler, which
