@@ -15,25 +15,16 @@ Public Class Vb03Tests
     End Sub
 
     <Fact>
-    Public Sub ResetLongValWritesDint1()
+    Public Sub ResetButtonsWriteDint1AndReal2()
         Dim path As String = Share()
         Using form As New Form1()
             form.Show()
             form.new_long_val.Text = "123456"
-            Assert.Null(ClickAndCloseMessage(form.Button_long))
-        End Using
-        Assert.Equal({"DINT 1 123456"}, Lines(path))
-    End Sub
-
-    <Fact>
-    Public Sub ResetFloatValWritesReal2()
-        Dim path As String = Share()
-        Using form As New Form1()
-            form.Show()
             form.new_float_val.Text = "-7.25"
+            Assert.Null(ClickAndCloseMessage(form.Button_long))
             Assert.Null(ClickAndCloseMessage(form.Button_float))
         End Using
-        Assert.Equal({"REAL 2 -7.25"}, Lines(path))
+        Assert.Equal({"DINT 1 123456", "REAL 2 -7.25"}, Lines(path))
     End Sub
 
     ' Text that is no whole number, or an empty float box, shows "Wrong value !" and writes nothing.
