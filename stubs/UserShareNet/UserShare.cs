@@ -6,6 +6,7 @@ using System;
 using System.Collections.Generic;
 using System.Globalization;
 using System.IO;
+using System.Linq;
 using System.Text;
 
 namespace UserShareNet
@@ -21,31 +22,33 @@ namespace UserShareNet
             }
         }
 
+        // The file's lines, none where it is absent.
+        static string[] Lines()
+        {
+            string path = FilePath;
+            return File.Exists(path) ? File.ReadAllLines(path, Encoding.UTF8) : new string[0];
+        }
+
+        static string Prefix(string type, ushort address)
+        {
+            return type + " " + address + " ";
+        }
+
         // The value stored under that type and address, or null where the file or the line is absent.
         static string Read(string type, ushort address)
         {
-            string path = FilePath;
-            if (!File.Exists(path))
-                return null;
-            string prefix = type + " " + address + " ";
-            foreach (string line in File.ReadAllLines(path, Encoding.UTF8))
-                if (line.StartsWith(prefix, StringComparison.Ordinal))
-                    return line.Substring(prefix.Length);
-            return null;
+            string prefix = Prefix(type, address);
+            string line = Lines().FirstOrDefault(l => l.StartsWith(prefix, StringComparison.Ordinal));
+            return line == null ? null : line.Substring(prefix.Length);
         }
 
         // Replaces the line of that type and address, or adds it.
         static void Write(string type, ushort address, string value)
         {
-            string path = FilePath;
-            string prefix = type + " " + address + " ";
-            List<string> lines = new List<string>();
-            if (File.Exists(path))
-                foreach (string line in File.ReadAllLines(path, Encoding.UTF8))
-                    if (!line.StartsWith(prefix, StringComparison.Ordinal))
-                        lines.Add(line);
+            string prefix = Prefix(type, address);
+            List<string> lines = Lines().Where(l => !l.StartsWith(prefix, StringComparison.Ordinal)).ToList();
             lines.Add(prefix + value);
-            File.WriteAllLines(path, lines);
+            File.WriteAllLines(FilePath, lines);
         }
 
         public static void Get_BOOL(ushort address, out byte value)
