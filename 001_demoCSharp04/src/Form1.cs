@@ -76,8 +76,9 @@ namespace demo_CSharp04
             if (buf.Length > 255)
                 return null;
 
-            // All bytes are decoded, so unused zero bytes become U+0000 characters.
-            string str = System.Text.Encoding.GetEncoding("UTF-8").GetString(buf, 0, buf.Length);
+            // The first zero byte ends the string; a buffer without one is decoded whole.
+            int length = Array.IndexOf(buf, (byte)0);
+            string str = System.Text.Encoding.GetEncoding("UTF-8").GetString(buf, 0, length < 0 ? buf.Length : length);
 
             return str;
         }

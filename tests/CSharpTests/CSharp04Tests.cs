@@ -1,4 +1,3 @@
-using System.Windows.Forms;
 using demo_CSharp04;
 using Xunit;
 
@@ -6,12 +5,6 @@ namespace CSharpTests
 {
     public class CSharp04Tests
     {
-        // The form decodes the whole buffer, so the text keeps its trailing NUL characters.
-        static string Shown(TextBox box)
-        {
-            return box.Text.Split('\0')[0];
-        }
-
         [Fact]
         public void StringsAtAddresses1To3ShowInTheirBoxes()
         {
@@ -19,9 +12,9 @@ namespace CSharpTests
             using (Form1 form = new Form1())
             {
                 form.Show();
-                Assert.True(Ui.WaitFor(() => Shown(form.string_val3) == "third"));
-                Assert.Equal("a longer first text", Shown(form.string_val));
-                Assert.Equal("second", Shown(form.string_val2));
+                Assert.True(Ui.WaitFor(() => form.string_val3.Text == "third"));
+                Assert.Equal("a longer first text", form.string_val.Text);
+                Assert.Equal("second", form.string_val2.Text);
             }
         }
 
