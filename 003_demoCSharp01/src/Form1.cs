@@ -19,7 +19,7 @@ namespace demo_CSharp01
 
             // Items are "1", "2", "3" in that order, so index + 1 matches the shown text; picking
             // "2" (index 1) writes 2. A cleared selection (-1) writes 0.
-            slot = (short)Convert.ToInt16(ComboBox1.SelectedIndex + 1);
+            slot = Convert.ToInt16(ComboBox1.SelectedIndex + 1);
             UserShare.Set_DINT(21, slot);
         }
 

@@ -187,20 +187,20 @@ namespace demo_CSharp02
             float val_single;
 
             //Scan AI
-            UserShareNet.UserShare.Get_REAL((ushort)9, out val_single);
+            UserShareNet.UserShare.Get_REAL(9, out val_single);
             AI_Value1.Text = val_single.ToString("0.000");
 
-            UserShareNet.UserShare.Get_REAL((ushort)10, out val_single);
+            UserShareNet.UserShare.Get_REAL(10, out val_single);
             AI_Value2.Text = val_single.ToString("0.000");
 
-            UserShareNet.UserShare.Get_REAL((ushort)11, out val_single);
+            UserShareNet.UserShare.Get_REAL(11, out val_single);
             AI_Value3.Text = val_single.ToString("0.000");
 
-            UserShareNet.UserShare.Get_REAL((ushort)12, out val_single);
+            UserShareNet.UserShare.Get_REAL(12, out val_single);
             AI_Value4.Text = val_single.ToString("0.000");
 
             //Scan AO-1
-            UserShareNet.UserShare.Get_REAL((ushort)1, out val_single);
+            UserShareNet.UserShare.Get_REAL(1, out val_single);
             // AO_Value1 has no send button; it shows the value at address 1 and is overwritten on
             // every tick.
             AO_Value1.Text = val_single.ToString("0.000");
@@ -210,7 +210,7 @@ namespace demo_CSharp02
         {
             // Both limits are inclusive, so exactly -10.0 and +10.0 pass. Returns 1 to accept, or
             // 0 after telling the operator.
-            if (float_val > 10.0F || float_val < (-10.0F))
+            if (float_val > 10.0F || float_val < -10.0F)
             {
                 MessageBox.Show("Value should be between -10.0 to +10.0 !");
                 return 0;
@@ -237,7 +237,7 @@ namespace demo_CSharp02
             if (check_87024(temp_single) == 0)
                 return;
             // Reached only after both checks pass; button N writes address N.
-            UserShareNet.UserShare.Set_REAL((ushort)4, temp_single);
+            UserShareNet.UserShare.Set_REAL(4, temp_single);
         }
 
         private void Button3_Click(object sender, System.EventArgs e)
@@ -256,7 +256,7 @@ namespace demo_CSharp02
                 return;
             if (check_87024(temp_single) == 0)
                 return;
-            UserShareNet.UserShare.Set_REAL((ushort)3, temp_single);
+            UserShareNet.UserShare.Set_REAL(3, temp_single);
         }
 
         private void Button2_Click(object sender, System.EventArgs e)
@@ -275,7 +275,7 @@ namespace demo_CSharp02
                 return;
             if (check_87024(temp_single) == 0)
                 return;
-            UserShareNet.UserShare.Set_REAL((ushort)2, temp_single);
+            UserShareNet.UserShare.Set_REAL(2, temp_single);
         }
 
         private void Form1_Load(object sender, System.EventArgs e)
