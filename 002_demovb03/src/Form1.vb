@@ -5,7 +5,6 @@ Public Class Form1
 
 
     Private is_try_ok As Byte
-    Dim temp_int16 As Short
     Dim temp_int32 As Integer
     Dim temp_single As Single
 
@@ -20,7 +19,6 @@ Public Class Form1
 
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim buf(255) As Byte
         Dim int32_val As Integer
         Dim float_value As Single
         Dim timer_value As Integer

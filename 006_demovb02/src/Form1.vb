@@ -1,7 +1,5 @@
 Public Class Form1
     Dim is_try_ok As Byte
-    Dim temp_int16 As Short
-    Dim temp_int32 As Integer
     Dim temp_single As Single
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A Windows Forms timer raises Tick on the UI thread, so ScanAI can set control text
